@@ -1,0 +1,4 @@
+Partial Class F_
+    Inherits System.Windows.Forms.Form
+
+End Class
