@@ -175,7 +175,7 @@ Public Class C_CalibAnz
 
     Private Sub SetPressure(i As Byte, MV As Single, c As Color)
         F_Cal.L_CalPr(HeadNr, i).BackColor = c
-        F_Cal.L_12_Head.BackColor = c
+        F_Cal.L_Head(HeadNr).BackColor = c
 
         F_Cal.L_CalPr(HeadNr, i).Text = MV.ToString("#0.000")
 

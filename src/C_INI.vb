@@ -44,7 +44,7 @@ Public Class C_INI
 	Public Integer_0 As Integer = 1
 	Public Integer_1 As Integer = 30
 	'
-	Private FileName_bin As String = OthersPath & "\LAB-BT3.bin"
+	Public FileName_bin As String = OthersPath & "\LAB-BT3.bin"
 	Private FileContend As String = ""
 	Private IniString As String = ""
 	Private oTB1 As TB

@@ -78,8 +78,8 @@ Public Class FZ_PlayRecord
 
     End Sub
     Private Function IsCommend()
-        If aLines(LineInd).Substring(0, 2) = "//" Or
-        aLines(LineInd).Substring(0, 2) = "He" Then
+        If aLines(LineInd).StartsWith("//") Or
+        aLines(LineInd).StartsWith("He") Then
             If aLines(LineInd).Substring(0, 6) = "//Head" Or
         aLines(LineInd).Substring(0, 2) = "He" Then
                 HeadAlt = HeadAnz

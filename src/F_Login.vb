@@ -103,6 +103,8 @@ Public Class F_Login
 				User = Split(M_Var_LAB.oINI.Pass06, "|")(0)
 			ElseIf Messages = True Then
 				MessageBox.Show(A01, A00)
+			Else
+				SM_Fehler = A01
 			End If
 		ElseIf PW = Split(M_Var_LAB.oINI.Pass07, "|")(1) Then
 			If Split(M_Var_LAB.oINI.Pass07, "|")(2).Contains(Level) Then

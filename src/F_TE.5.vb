@@ -44,7 +44,7 @@ Partial Public Class F_TE
         Dim classText As String = If(xPos < 80, (classWidth * classNr).ToString & " -< " & (classWidth * (classNr + 1)).ToString, "> " & (classWidth * classNr).ToString)
 
         If 0 <= classNr And classNr <= F_SM.nKlassenAnzahl And F_SM.lHistOK Then
-            C1SuperTooltip1.SetToolTip(L_HistVolum, "Volume Histogram. Class: " & classText & " liter - " & F_SM.aKV(CInt(xPos / nKSW)).Done.ToString & " pieces")
+            C1SuperTooltip1.SetToolTip(L_HistVolum, "Volume Histogram. Class: " & classText & " liter - " & F_SM.aKV(classNr).Done.ToString & " pieces")
         End If
     End Sub
 #End Region

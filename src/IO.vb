@@ -1,4 +1,4 @@
-Public Class IO
+Public Class F_IO
     Public TB As TextBox()
     Public L As Label()
     Private Sub I_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -19,7 +19,7 @@ Module M_DataCom
             GoTo P1
         End If
         If F_.SerialPort1.IsOpen And ComRun Then
-            Array.Copy(RX1, RX2, RX1.GetUpperBound(0))
+            Array.Copy(RX1, RX2, RX1.Length)
             RX2ind = RX1ind : RX1ind = 0
             If AA.Length = 0 Then
                 If F_TE.Visible OrElse F_Cal.Visible OrElse F_Check_IM.Visible Then
@@ -82,7 +82,7 @@ Module M_DataCom
 P1:
         T.TraceRX2Burst()
         TraceSelect1a()
-        If F_TE.nRunningsHeads = 0 Then TB.WriteLogInterval(0, LogPath_InpDevWork & "\", LogPath_InpDevWork, False, True)
+        If F_TE.nRunningsHeads = 0 Then TB.WriteLogInterval(0, LogPath & LogPath_InpDevWork & "\", LogPath_InpDevWork, False, True)
         If LogInpData.Running Then
             If F_TE.nRunningsHeads <> nRHalt Then
                 nRHalt = F_TE.nRunningsHeads

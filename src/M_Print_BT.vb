@@ -136,7 +136,7 @@ Module M_Print_BT
 
         For i = 1 To F_TE.iResAnz
             iHeadNr = F_TE.aRes(i).Head
-            If iHeadNr >= 1 And iHeadNr < 12 Then bUsed(iHeadNr) = True
+            If iHeadNr >= 1 And iHeadNr <= 12 Then bUsed(iHeadNr) = True
         Next
 
         ' Nr 0 draws the label column only.
@@ -211,9 +211,9 @@ Module M_Print_BT
             ' Uses the F_SM state the caller loaded for this head only.
             SetTextStat()
 
-            ' Each "0" character in the two-digit number becomes a space, e.g. head 5 prints "Head
-            ' 5".
-            ra.Children.Add(New C1.C1Preview.RenderText("Head" & Replace(Nr.ToString("00"), 0, " ")) With {.X = dx, .Y = 0 * h})
+            ' The number is padded on the left to two characters, e.g. head 5 prints "Head 5" and head
+            ' 10 "Head10".
+            ra.Children.Add(New C1.C1Preview.RenderText("Head" & Nr.ToString().PadLeft(2)) With {.X = dx, .Y = 0 * h})
 
             ra.Children.Add(New C1.C1Preview.RenderText(TextStat(1)) With {.X = dx, .Y = 1 * h})
             ra.Children.Add(New C1.C1Preview.RenderText(TextStat(2)) With {.X = dx, .Y = 2 * h})

@@ -218,6 +218,7 @@ Module M_Print_alt
                             F_TE.aRes(nn).Datum, _
                             ForTime(F_TE.aRes(nn).Zeit))
                 g.DrawString(sLine, Fnt, Brushes.Black, x + Col * PrintWidth / 3, y, sf)
+                sLine = String.Format("{0,8}", F_SM.ForPr(F_TE.aRes(nn).Pressure))
                 If F_TE.aRes(nn).PassPre Then
                     ' Column 24 is where "Pressure" starts in sHead (" No|" 4 + "      Date|" 11 +
                     ' "    Time|" 9). When PassPre is set, the text is drawn bold, underlined and

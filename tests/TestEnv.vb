@@ -1,0 +1,41 @@
+''' <summary>
+''' Shared setup of the tests: the program's folders point at a fresh folder of this test run, the
+''' settings are the defaults (oINI, as on a first start, without the start's message boxes) and a
+''' calibration file exists, as F_ Load and the first start leave them.
+''' </summary>
+Public Module TestEnv
+    Private Done As Boolean = False
+    Public Root As String
+
+    Public Sub Init()
+        If Done Then Return
+        Done = True
+        Root = IO.Path.Combine(IO.Path.GetTempPath(), "labbt03-tests-" & Date.Now.ToString("yyyyMMdd-HHmmss-fff")) & IO.Path.DirectorySeparatorChar
+        ProgrammVersion = "LAB - Burst-Test         Version: " & VersString
+        LabTest = "BT3" : DotTest = ".BT3"
+        CalibPath = Root & "Calibration" & IO.Path.DirectorySeparatorChar
+        CalFileName = "BT3.CAL"
+        TestPath = Root & "Test" & IO.Path.DirectorySeparatorChar
+        TemplatePath = Root & "Template" & IO.Path.DirectorySeparatorChar
+        LogPath = Root & "Log" & IO.Path.DirectorySeparatorChar
+        OthersPath = Root & "Others" & IO.Path.DirectorySeparatorChar
+        For Each d As String In {CalibPath, TestPath, TemplatePath, LogPath, OthersPath}
+            IO.Directory.CreateDirectory(d)
+        Next
+        oINI = New C_INI
+        oINI.Save()
+        ' The theoretical calibration of F_Cal, as written when no calibration file exists.
+        My.Forms.F_Cal.SaveCal()
+        My.Forms.F_Cal.LoadCalibration("F_", True, "")
+        LoadDefaultLicence()
+    End Sub
+
+    ' The built-in company header, as F_ Load sets it when OthersPath holds no Lab-Ident file.
+    Private Sub LoadDefaultLicence()
+        LI_Names = {"This is a internal resource\Lab-Ident welteren dummy joke header"}
+        LI_Header = {My.Resources.Lab_Ident}
+        LI_License = {True}
+        LI_Anz = 1
+        LI_AktIndex = 0
+    End Sub
+End Module
