@@ -119,7 +119,7 @@ Public Class FZ_PlayRecord
         SimModeNr = 1
         F_.RL_InpDev.Text = "PlayRec"
         F_FD.L_TestPath.Text = TestPath
-        F_FD.TB_TestFile.Text = "" & "PlayRecord.BT3"
+        F_FD.TB_TestFile.Text = "" & "PlayRecord"
         F_FD.StartClick()
 
         F_.Test()

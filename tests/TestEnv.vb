@@ -2,6 +2,9 @@
 ''' Shared setup of the tests: the program's folders point at a fresh folder of this test run, the
 ''' settings are the defaults (oINI, as on a first start, without the start's message boxes) and a
 ''' calibration file exists, as F_ Load and the first start leave them.
+''' The test project's root namespace is LAB_BT03 and it has no My of its own, so My is the
+''' program's: tests reach its forms' default instances as My.Forms.F_SM, My.Forms.F_TE, ...
+''' All tests run one after the other on one thread (xunit.runner.json).
 ''' </summary>
 Public Module TestEnv
     Private Done As Boolean = False
