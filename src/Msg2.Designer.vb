@@ -53,7 +53,7 @@ Partial Public Class Msg2
         Me.Controls.Add(Me.TextBox1)
         Me.Name = "Msg2"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Message Sticker"
         Me.TopMost = True
         Me.ResumeLayout(False)
