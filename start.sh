@@ -14,15 +14,7 @@ cp explorer-bin/explorer.exe .
 touch 'bin\libad4.dll' 'bin\msvcr110.dll'
 
 # The printer: a virtual PDF printer (CUPS with cups-pdf); printed PDFs land in run/PDF.
-if ! command -v lpadmin >/dev/null; then
-    apt-get install -y --no-install-recommends cups printer-driver-cups-pdf
-fi
-mkdir -p /run/cups PDF
-sed -i "s#^Out .*#Out $PWD/PDF#" /etc/cups/cups-pdf.conf
-/usr/sbin/cupsd -f & CUPSD=$!
+CUPSD=$(../.ci/pdf-printer PDF)
 trap 'kill $CUPSD' EXIT
-for i in $(seq 1 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.2; done
-lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
-lpadmin -d PDF
 
 xvfb-run -a -s "-screen 0 1280x1024x24" mono bin/LAB-BT03-*.exe

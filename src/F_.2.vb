@@ -102,8 +102,10 @@ Partial Public Class F_
         ' PrintableArea is given in hundredths of an inch and the page unit was just set to
         ' millimetres, so 0.254 converts it. For example, 827 hundredths (8.27 in) gives 210.06
         ' mm.
-        Dim PageWidth As Single = CSng(PrintDocument1.DefaultPageSettings.PrintableArea.Width * 0.254)
-        Dim PageHeight As Single = CSng(PrintDocument1.DefaultPageSettings.PrintableArea.Height * 0.254)
+        Dim PA As RectangleF = PrintDocument1.DefaultPageSettings.PrintableArea
+        If PA.IsEmpty Then PA = e.PageBounds ' Mono leaves PrintableArea empty
+        Dim PageWidth As Single = CSng(PA.Width * 0.254)
+        Dim PageHeight As Single = CSng(PA.Height * 0.254)
 
         Dim LeftM As Single = 22
         Dim TopM As Single = 10

@@ -585,6 +585,8 @@ Namespace C1.Win.C1Preview
             mPrev.Enabled = mIndex > 0
             mNext.Enabled = mIndex < PageCount - 1
             mSave.Enabled = PageCount > 0
+            ' Saving the pages is a way of printing them: it is there only when printing is.
+            mSave.Available = mPrint.Available
             mPrint.Enabled = PageCount > 0
             Dim old As Image = mPage.Image
             mPage.Image = If(PageCount = 0, Nothing, mDocument.RenderPage(mIndex, 1.5F))
@@ -638,6 +640,7 @@ Namespace C1.Win.C1Preview
 
         ''' <summary>Saves the pages as PNG images: name.png, or name_1.png, name_2.png, ... for several pages.</summary>
         Private Sub mSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mSave.Click
+            If Not mPrint.Available Then Exit Sub
             Using dlg As New SaveFileDialog With {.Filter = "PNG image (*.png)|*.png", .FileName = "Report.png"}
                 If dlg.ShowDialog(FindForm()) <> DialogResult.OK Then Exit Sub
                 Dim stem As String = IO.Path.Combine(IO.Path.GetDirectoryName(dlg.FileName), IO.Path.GetFileNameWithoutExtension(dlg.FileName))

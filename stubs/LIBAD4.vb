@@ -4,7 +4,7 @@
 ' LIBAD4_TABLE (a text file, one row of up to 16 voltages per scan of the channels, separated by
 ' blanks, tabs or ";", "." as decimal point). Each new scan (a channel number lower than the one
 ' read before) takes the next row; after the last row that row is held. A channel without a
-' value reads 0 V.
+' value reads 0 V. A table written anew (a newer file time) is played from its first row again.
 Imports System.Globalization
 
 Namespace LIBAD4
@@ -13,25 +13,12 @@ Namespace LIBAD4
         Private ReadOnly OpenHandles As New List(Of Integer)
         Private NextHandle As Integer = 1
         Private Rows As New List(Of Single())
+        Private TableTime As Date
         Private RowNr As Integer = 0
         Private LastChannel As Integer = 0
 
         Public Function ad_open(ByVal name As String) As Integer
-            Rows = New List(Of Single())
-            Dim table As String = Environment.GetEnvironmentVariable("LIBAD4_TABLE")
-            If Not String.IsNullOrEmpty(table) AndAlso IO.File.Exists(table) Then
-                For Each line As String In IO.File.ReadAllLines(table)
-                    Dim parts() As String = line.Split(New Char() {" "c, ChrW(9), ";"c}, StringSplitOptions.RemoveEmptyEntries)
-                    If parts.Length = 0 Then Continue For
-                    Dim row(16) As Single
-                    For c As Integer = 1 To Math.Min(16, parts.Length)
-                        Single.TryParse(parts(c - 1), NumberStyles.Float, CultureInfo.InvariantCulture, row(c))
-                    Next
-                    Rows.Add(row)
-                Next
-            End If
-            RowNr = 0
-            LastChannel = 0
+            LoadTable()
             errno = 0
             OpenHandles.Add(NextHandle)
             NextHandle += 1
@@ -49,10 +36,38 @@ Namespace LIBAD4
                 errno = 9
                 Return errno
             End If
-            If channel < LastChannel AndAlso RowNr < Rows.Count - 1 Then RowNr += 1
+            If channel < LastChannel Then
+                If TableFile() <> "" AndAlso IO.File.GetLastWriteTime(TableFile()) <> TableTime Then
+                    LoadTable()
+                ElseIf RowNr < Rows.Count - 1 Then
+                    RowNr += 1
+                End If
+            End If
             LastChannel = channel
             volt = If(Rows.Count > 0 AndAlso channel >= 1 AndAlso channel <= 16, Rows(RowNr)(channel), 0)
             Return 0
         End Function
+
+        Private Function TableFile() As String
+            Dim table As String = Environment.GetEnvironmentVariable("LIBAD4_TABLE")
+            Return If(Not String.IsNullOrEmpty(table) AndAlso IO.File.Exists(table), table, "")
+        End Function
+
+        Private Sub LoadTable()
+            Rows = New List(Of Single())
+            RowNr = 0
+            LastChannel = 0
+            If TableFile() = "" Then Return
+            TableTime = IO.File.GetLastWriteTime(TableFile())
+            For Each line As String In IO.File.ReadAllLines(TableFile())
+                Dim parts() As String = line.Split(New Char() {" "c, ChrW(9), ";"c}, StringSplitOptions.RemoveEmptyEntries)
+                If parts.Length = 0 Then Continue For
+                Dim row(16) As Single
+                For c As Integer = 1 To Math.Min(16, parts.Length)
+                    Single.TryParse(parts(c - 1), NumberStyles.Float, CultureInfo.InvariantCulture, row(c))
+                Next
+                Rows.Add(row)
+            Next
+        End Sub
     End Module
 End Namespace

@@ -10,7 +10,7 @@ Public Class BurstTestTests
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ms-MY")
     End Sub
 
-    ' One tick with one 6-byte record of head 1: pressure raw value (12 bit), key value, switches.
+    ' One tick with one 6-byte record of head 1: pressure raw value (12 bit), key value, no switch.
     ' Before it, the head's test clock goes back by the given seconds, as if they had passed
     ' (the volume is the flow times the running time).
     Private Sub Tick(ByVal raw As Integer, ByVal key As Byte, Optional ByVal seconds As Integer = 0)
@@ -21,8 +21,8 @@ Public Class BurstTestTests
         DataCom()
     End Sub
 
-    ' A new test file (an existing one would be continued) and F_TE on screen, then the start key of head 1 and pressures [kPa] one
-    ' second apart (theoretical calibration: 800 raw steps a kPa).
+    ' A new test file (an existing one would be continued) and F_TE on screen, then the start key
+    ' of head 1 and pressures [kPa] one second apart (theoretical calibration: 800 raw steps a kPa).
     Private Sub RunHead1(ParamArray kPa() As Double)
         My.Forms.F_.CloseTest()
         My.Forms.F_FD.L_TestPath.Text = TestPath
