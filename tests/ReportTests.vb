@@ -46,6 +46,18 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub EachHeadStatistics_HaveAColumnForEveryHeadUsed()
+        Assert.False(My.Forms.F_TE.SektData2Result({"[Data]", "2024-05-01;10:00:00;1.50;30.00;-;10", "2024-05-01;10:01:00;0.90;31.00;-;12"}))
+        My.Forms.F_PV_Mea.F_Show("S")
+        My.Forms.F_PV_Mea_Strg.CB_EHSta.Checked = True
+        Dim doc As String = Texts(My.Forms.F_PV_Mea.C1PrintDocument1.Body)
+        Assert.Contains("|Head10|", doc)
+        Assert.Contains("|Head12|", doc)
+        My.Forms.F_PV_Mea_Strg.CB_EHSta.Checked = False
+        My.Forms.F_PV_Mea.Close()
+    End Sub
+
+    <Fact>
     Public Sub CalibrationSheet_ShowsTheSavedCalibration()
         Dim lines() As String = Split(IO.File.ReadAllText(CalibPath & CalFileName), vbCrLf)
         My.Forms.F_PV_Cal.F_Show()
