@@ -37,7 +37,8 @@ Namespace LIBAD4
                 Return errno
             End If
             If channel < LastChannel Then
-                If TableFile() <> "" AndAlso IO.File.GetLastWriteTime(TableFile()) <> TableTime Then
+                Dim table As String = TableFile()
+                If table <> "" AndAlso IO.File.GetLastWriteTime(table) <> TableTime Then
                     LoadTable()
                 ElseIf RowNr < Rows.Count - 1 Then
                     RowNr += 1
@@ -57,9 +58,10 @@ Namespace LIBAD4
             Rows = New List(Of Single())
             RowNr = 0
             LastChannel = 0
-            If TableFile() = "" Then Return
-            TableTime = IO.File.GetLastWriteTime(TableFile())
-            For Each line As String In IO.File.ReadAllLines(TableFile())
+            Dim table As String = TableFile()
+            If table = "" Then Return
+            TableTime = IO.File.GetLastWriteTime(table)
+            For Each line As String In IO.File.ReadAllLines(table)
                 Dim parts() As String = line.Split(New Char() {" "c, ChrW(9), ";"c}, StringSplitOptions.RemoveEmptyEntries)
                 If parts.Length = 0 Then Continue For
                 Dim row(16) As Single

@@ -7,7 +7,6 @@ Public Class BurstTestTests
 
     Public Sub New()
         TestEnv.Init()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ms-MY")
     End Sub
 
     ' One tick with one 6-byte record of head 1: pressure raw value (12 bit), key value, no switch.

@@ -6,8 +6,6 @@ Public Class StandardManagerTests
 
     Public Sub New()
         TestEnv.Init()
-        ' "." is the decimal point, as F_ Load sets it.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ms-MY")
     End Sub
 
     ' The default standard and "T": more than 1.00 kPa and 18.00 liter, 3 valid tests, 1 fail accepted.

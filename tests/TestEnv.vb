@@ -11,6 +11,8 @@ Public Module TestEnv
     Public Root As String
 
     Public Sub Init()
+        ' As F_ Load sets it: "." is the decimal point of the program's culture.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ms-MY")
         If Done Then Return
         Done = True
         Root = IO.Path.Combine(IO.Path.GetTempPath(), "labbt03-tests-" & Date.Now.ToString("yyyyMMdd-HHmmss-fff")) & IO.Path.DirectorySeparatorChar
@@ -25,8 +27,6 @@ Public Module TestEnv
         For Each d As String In {CalibPath, TestPath, TemplatePath, LogPath, OthersPath}
             IO.Directory.CreateDirectory(d)
         Next
-        ' As F_ Load sets it: "." is the decimal point of the program's culture.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ms-MY")
         oINI = New C_INI
         oINI.Save()
         ' The theoretical calibration of F_Cal, as written when no calibration file exists.
