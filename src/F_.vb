@@ -27,6 +27,9 @@ Partial Public Class F_
         Me.Location = New Point(oINI.MainWindowLocation.X, oINI.MainWindowLocation.Y)
         Me.Size = New Point(oINI.MainWindowSize.X, oINI.MainWindowSize.Y)
         Me.WindowState = oINI.MainWindowState
+        ' Under Mono this resize leaves the hidden panels where the autoscaling put them, and their
+        ' distance to the window's edge is then taken from there: shown once, they move with the size.
+        Panel2.Visible = True : Panel2.Visible = False : Panel3.Visible = True : Panel3.Visible = False
 
         ' welteren neu in Abstand 43!!! neue Funktion
         L_Voltages = New Label() {L_01, L_01, L_02, L_03, L_04, L_05, L_06, L_07, L_08, L_09, L_10, L_11, L_12, L_13, L_14, L_15, L_16}
