@@ -213,10 +213,10 @@ Public Class C_INI
 		WriteAllText(FileName_bin, wrapper.EncryptData(IniString))
 	End Sub
 	Public Sub Show(Optional ByVal x As Short = 0, Optional ByVal y As Short = -1)
-		If oTB1 Is Nothing Then
+		If oTB1 Is Nothing OrElse oTB1.IsDisposed Then
 			oTB1 = New TB
 		End If
-		If oTB2 Is Nothing Then
+		If oTB2 Is Nothing OrElse oTB2.IsDisposed Then
 			oTB2 = New TB
 		End If
 		CreateIniString()

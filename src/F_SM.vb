@@ -122,7 +122,8 @@ Public Class F_SM
     ''' <summary>
     ''' Makes row r the current standard (row 1 if r is not in the table): TB_*, limits,
     ''' oINI.LastStandard, both lists, the table and F_TE's limit curve follow it. Where F_TE.CB_SM
-    ''' changes, F_TE's own handler rates the results anew while the test is shown.
+    ''' changes, F_TE's own handler rates the results anew while the test is shown; RateHiddenTest
+    ''' does it while the test is hidden.
     ''' </summary>
     Private Sub SetStandard(ByVal r As Integer)
         If r < 1 Or r >= C1FlexGrid1.Rows.Count Then r = 1
@@ -137,6 +138,25 @@ Public Class F_SM
         F_TE.CB_SM.SelectedIndex = r - 1
         F_FD.CB_SM.SelectedIndex = r - 1
         F_TE.ShowLimitGrafs()
+        RateHiddenTest()
+    End Sub
+
+    ''' <summary>
+    ''' F_TE's table holds the results once F_TE has shown them after the test's start (ShowGrid);
+    ''' until then they are rated without it, and the table takes their marks when it is filled.
+    ''' </summary>
+    Private Sub RateHiddenTest()
+        If F_TE.Visible Then Return
+        If F_TE.C1FlexGrid1.Rows.Count > F_TE.iResAnz Then
+            F_TE.RenewResTableColor()
+            Return
+        End If
+        SM_reset(nScalaP, nScalaV)
+        For i As Integer = 1 To F_TE.iResAnz
+            SM_set(i)
+            F_TE.aRes(i).PassPre = PressLastFail
+            F_TE.aRes(i).PassVol = VolumLastFail
+        Next
     End Sub
 
     Private Sub NewStandard(ByVal r As Integer)

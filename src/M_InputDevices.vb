@@ -58,7 +58,7 @@ Module M_InputDevices
         F_.SerialPort1.Close()
         ComPortName = "COM" & oINI.ComPortNo.ToString()
         ' An empty COM-number field leaves the port closed without any message.
-        If F_Set.TB_ComNr.Text.Length <> 0 Then
+        If oINI.ComPortNo.Length <> 0 Then
             ' und der Com-Port verfuegbar ist, wird er eingestellt und geoeffnet
             If ComPortNrAv = False Then
                 F_.RL_InpDev.Text = "NE " & oINI.ComPortNo

@@ -201,8 +201,8 @@ Module M_Print_BT
             ra.Children.Add(New C1.C1Preview.RenderText("                  [liter]:") With {.X = dx, .Y = 10 * h})
 
             ra.Children.Add(New C1.C1Preview.RenderText("Valid measurements    [#]:") With {.X = dx, .Y = 12 * h})
-            ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Volume   [#]:") With {.X = dx, .Y = 13 * h})
-            ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Pressure [#]:") With {.X = dx, .Y = 14 * h})
+            ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Pressure [#]:") With {.X = dx, .Y = 13 * h})
+            ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Volume   [#]:") With {.X = dx, .Y = 14 * h})
             ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Pin-Hole [#]:") With {.X = dx, .Y = 15 * h})
             ra.Children.Add(New C1.C1Preview.RenderText("Condoms fail Total    [#]:") With {.X = dx, .Y = 16 * h})
 

@@ -47,12 +47,17 @@ Public Class ReportTests
 
     <Fact>
     Public Sub EachHeadStatistics_HaveAColumnForEveryHeadUsed()
-        Assert.False(My.Forms.F_TE.SektData2Result({"[Data]", "2024-05-01;10:00:00;1.50;30.00;-;10", "2024-05-01;10:01:00;0.90;31.00;-;12"}))
+        ' Head 10 fails in volume only, under any standard of the tests.
+        Assert.False(My.Forms.F_TE.SektData2Result({"[Data]", "2024-05-01;10:00:00;2.00;10.00;-;10", "2024-05-01;10:01:00;0.90;31.00;-;12"}))
         My.Forms.F_PV_Mea.F_Show("S")
         My.Forms.F_PV_Mea_Strg.CB_EHSta.Checked = True
         Dim doc As String = Texts(My.Forms.F_PV_Mea.C1PrintDocument1.Body)
         Assert.Contains("|Head10|", doc)
         Assert.Contains("|Head12|", doc)
+        ' The label column (15 rows) comes right before head 10's column, row by row.
+        Dim t() As String = doc.Split("|"c)
+        Dim Head10 = Function(label As String) t(Array.IndexOf(t, label) + 16).Trim
+        Assert.Equal({"1", "0"}, {Head10("Condoms fail Volume   [#]:"), Head10("Condoms fail Pressure [#]:")})
         My.Forms.F_PV_Mea_Strg.CB_EHSta.Checked = False
         My.Forms.F_PV_Mea.Close()
     End Sub

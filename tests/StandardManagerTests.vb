@@ -99,6 +99,8 @@ Public Class StandardManagerTests
     Public Sub Standard_AddedIsSavedListedChosenAndLoadedBack()
         IO.File.Delete(OthersPath & "LAB-BT3-Standards.txt")
         oINI.LastStandard = 1
+        ' 1.20 kPa passes the default standard (1.00 kPa), not the one added (1.5 kPa).
+        Results("1.20;30.00;-")
         With My.Forms.F_SM
             .SM_Load()
             Assert.Equal({"ISO 4074 default", "1"}, { .TB_Name.Text, My.Forms.F_TE.CB_SM.Items.Count.ToString})
@@ -109,10 +111,16 @@ Public Class StandardManagerTests
             Assert.Equal({2, 2, 2, 1}, {My.Forms.F_TE.CB_SM.Items.Count, My.Forms.F_FD.CB_SM.Items.Count, oINI.LastStandard, My.Forms.F_FD.CB_SM.SelectedIndex})
             Assert.Equal(1.5F, .LimitPress)
             Assert.StartsWith("Own", My.Forms.F_TE.CB_SM.Text)
+            ' The burst-test screen is hidden: its results are rated against the new standard all the
+            ' same, before its table holds them, and after.
+            Assert.True(My.Forms.F_TE.aRes(1).PassPre)
+            Assert.Equal(1, .nPFail)
+            My.Forms.F_TE.ShowGrid(False)
             ' Chosen in the file dialog: the test's list and the limits follow.
             My.Forms.F_FD.CB_SM.SelectedIndex = 0
             Assert.Equal({"0", "1", "1.00"}, {My.Forms.F_TE.CB_SM.SelectedIndex.ToString, oINI.LastStandard.ToString, .TB_MinP.Text})
             Assert.Equal(1.0F, .LimitPress)
+            Assert.Equal({"ISO 4074 default", "0", "False"}, {My.Forms.F_TE.L_NameOfStandard.Text, .nPFail.ToString, My.Forms.F_TE.aRes(1).PassPre.ToString})
             .ShowSM(False)
         End With
         ' A new start reads the file back.
