@@ -82,4 +82,31 @@ Public Class BurstTestTests
             TE.Visible = False
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Calibration_PointSavedAndLoadedBack_MovesTheHeadsPressureReading()
+        Dim calibration As String = IO.File.ReadAllText(CalibPath & CalFileName)
+        Try
+            ' 4.4 V on head 1 (400 raw steps a volt) is in the band of calibration point 2 (3 to 5 V).
+            My.Forms.F_Cal.Show()
+            Tick(1760, 255)
+            Assert.Equal("4.400", My.Forms.F_Cal.L_01_Volt.Text)
+            My.Forms.F_Cal.B_CalPr.PerformClick()
+            My.Forms.F_Cal.B_save_close.PerformClick()
+            Assert.StartsWith("4.400;C;", Split(IO.File.ReadAllText(CalibPath & CalFileName), vbCrLf)(3))
+            CalPr(1, 2) = 0
+            My.Forms.F_Cal.LoadCalibration("F_", True, "")
+            Assert.Equal(4.4F, CalPr(1, 2))
+            ' Point 2 stands for 2 kPa: the head reads 2.00 kPa at 4.4 V (2.20 by the theoretical one).
+            RunHead1()
+            Tick(1760, 255, 1)
+            Assert.Equal("2.00", My.Forms.F_TE.L_Press(1).Text)
+        Finally
+            ' The run ends: the pressure drops past 3 liter.
+            Tick(40, 255, 7)
+            My.Forms.F_TE.Visible = False
+            IO.File.WriteAllText(CalibPath & CalFileName, calibration)
+            My.Forms.F_Cal.LoadCalibration("F_", True, "")
+        End Try
+    End Sub
 End Class

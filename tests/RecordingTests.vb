@@ -1,20 +1,4 @@
 Public Class RecordingTests
-    ' Answers the next file dialog with the given file, as a user keys its name in and clicks Open.
-    Private Shared Sub AnswerFileDialog(ByVal FileName As String)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal AndAlso f.GetType().Name = "DialogForm" Then
-                                       t.Stop()
-                                       f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FileName
-                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                       Return
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Public Sub RecordingPlaysBackIntoTheSameRecordsWithItsCalibration()
         TestEnv.Init()
@@ -43,7 +27,7 @@ Public Class RecordingTests
         Dim player As FZ_PlayRecord = My.Forms.FZ_PlayRecord
         player.Show()
         player.CB_Skip0Head.Checked = False
-        AnswerFileDialog(recording)
+        TestEnv.AnswerFileDialog(recording)
         player.B_RecFile.PerformClick()
         Assert.Equal(recording, player.L_Filename.Text)
         player.B_PlaySim.PerformClick()

@@ -35,6 +35,23 @@ Public Module TestEnv
         LoadDefaultLicence()
     End Sub
 
+    ' Answers the next file dialog (Mono's) with the given file, as a user keys its name in and
+    ' clicks Open or Save.
+    Public Sub AnswerFileDialog(ByVal FileName As String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal AndAlso f.GetType().Name = "DialogForm" Then
+                                       t.Stop()
+                                       f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FileName
+                                       f.AcceptButton.PerformClick()
+                                       Return
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
     ' The built-in company header, as F_ Load sets it when OthersPath holds no Lab-Ident file.
     Private Sub LoadDefaultLicence()
         LI_Names = {"This is a internal resource\Lab-Ident welteren dummy joke header"}
