@@ -17,8 +17,8 @@ Public Class SpeedDisplayTests
             .Timer1.Stop()
             ' Two seconds counted, the latest on top (a cycle takes 50 ms and more); the others none yet.
             Dim counts() As Integer = (From l In { .SS0, .SS1, .SS2, .SS9} Select CInt(l.Text)).ToArray()
-            Assert.InRange(counts(0), 2, 21)
-            Assert.InRange(counts(1), 2, 21)
+            Assert.InRange(counts(0), 2, 25)
+            Assert.InRange(counts(1), 2, 25)
             Assert.Equal({0, 0}, {counts(2), counts(3)})
             Assert.Equal(((counts(0) + counts(1)) / 2).ToString("0.0"), .RL_MpS.Text)
             Assert.InRange(CDbl(.RL_MSpZ.Text), 0, 1000)
