@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Shared setup of the tests: the program's folders point at a fresh folder of this test run, the
-''' settings are the defaults (oINI, as on a first start, without the start's message boxes) and a
-''' calibration file exists, as F_ Load and the first start leave them.
+''' settings are the defaults (oINI, as on a first start, without the start's message boxes), a
+''' calibration file exists and the standards are loaded, as F_ Load, F_ Shown and the first start
+''' leave them.
 ''' The test project's root namespace is LAB_BT03 and it has no My of its own, so My is the
 ''' program's: tests reach its forms' default instances as My.Forms.F_SM, My.Forms.F_TE, ...
 ''' All tests run one after the other on one thread (xunit.runner.json).
@@ -33,6 +34,8 @@ Public Module TestEnv
         My.Forms.F_Cal.SaveCal()
         My.Forms.F_Cal.LoadCalibration("F_", True, "")
         LoadDefaultLicence()
+        ' The standards, as F_ Shown loads them.
+        My.Forms.F_SM.SM_Load()
     End Sub
 
     ' Answers the next file dialog (Mono's) with the given file, as a user keys its name in and
