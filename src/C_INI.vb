@@ -58,7 +58,7 @@ Public Class C_INI
 			aStrings = Split(FileContend, CrLf)
 			Dim aSS() As String
 			For i As Short = 0 To aStrings.Length - 1
-				aSS = Split(aStrings(i), "=")
+				aSS = Split(aStrings(i), "=", 2)
 				If aSS(indexText) = VN(0) Then
 					MainWindowLocation = New Point(Split(aSS(1), ";")(0), Split(aSS(1), ";")(1))
 				End If
@@ -180,9 +180,9 @@ Public Class C_INI
 		IniString &= VN(5) & "=" & ComPortNo & CrLf
 		IniString &= VN(6) & "=" & ScalePressure & CrLf
 		IniString &= VN(7) & "=" & ScaleVolume & CrLf
-		IniString &= VN(8) & "=" & LimitOfLow.ToString & CrLf
-		IniString &= VN(9) & "=" & PreCor.ToString & CrLf
-		IniString &= VN(10) & "=" & VolCor.ToString & CrLf
+		IniString &= VN(8) & "=" & LimitOfLow.ToString(System.Globalization.CultureInfo.InvariantCulture) & CrLf
+		IniString &= VN(9) & "=" & PreCor.ToString(System.Globalization.CultureInfo.InvariantCulture) & CrLf
+		IniString &= VN(10) & "=" & VolCor.ToString(System.Globalization.CultureInfo.InvariantCulture) & CrLf
 		IniString &= VN(11) & "=" & LastStandard.ToString & CrLf
 		IniString &= VN(12) & "=" & ADConv.ToString & CrLf
 		IniString &= VN(13) & "=" & LogMan.ToString & CrLf

@@ -13,10 +13,15 @@ Public Class HelperClassesTests
     <Fact>
     Public Sub SettingsSavedAreReadBackByOpen()
         TestEnv.Init()
-        Dim saved As New C_INI With {.NumberOfHeads = 7, .ScaleVolume = "60", .LastStandard = 3, .ADConv = True}
+        Dim saved As New C_INI With {.NumberOfHeads = 7, .ScaleVolume = "60", .LastStandard = 3, .ADConv = True,
+                                     .LimitOfLow = 0.5, .Pass00 = "Anna|pw=1|3"}
+        ' F_ Load opens (and on a first start saves) the settings before it sets the program's culture.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         saved.Save()
         Dim loaded As New C_INI
         loaded.Open()
+        TestEnv.Init()
+        Assert.Equal({0.5F, "Anna|pw=1|3"}, {loaded.LimitOfLow, loaded.Pass00})
         Assert.Equal(7, CInt(loaded.NumberOfHeads))
         Assert.Equal("60", loaded.ScaleVolume)
         Assert.Equal(3, loaded.LastStandard)
