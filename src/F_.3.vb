@@ -68,7 +68,11 @@ Partial Public Class F_
         F_Check_IM.Visible = Not F_Check_IM.Visible
     End Sub
     Private Sub ZielEinesLinkToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZielEinesLinkToolStripMenuItem.Click
-        Dim LinkdateiString As String = "C:\Users\Anwender\AppData\Roaming\Microsoft\Windows\Start Menu\Programs\LAB-WT04-250208 (64Bit)"
+        Dim LinkdateiString As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Programs), "LAB-WT04-250208 (64Bit).lnk")
+        If Not My.Computer.FileSystem.FileExists(LinkdateiString) Then
+            T.Z("Linkdatei nicht gefunden: " & LinkdateiString)
+            Exit Sub
+        End If
         Dim LinkString As String = CStr(My.Computer.FileSystem.ReadAllText(LinkdateiString))
         ' If "OS" is absent, IndexOf returns -1, so the cut starts at index 2.
         LinkString = LinkString.Substring(LinkString.IndexOf("OS") + 3)
