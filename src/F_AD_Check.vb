@@ -88,7 +88,10 @@ Public Class F_AD_Check
     End Sub
     '----------------------------------------------------------------------------------
     Private Sub F_AD_Check_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-
+        If adh >= 0 Then
+            LIBAD4.LIBAD.ad_close(adh) 'close device
+            adh = -1
+        End If
     End Sub
     '----------------------------------------------------------------------------------
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
