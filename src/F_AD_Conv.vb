@@ -185,10 +185,10 @@ Public Class F_AD_Conv
 
     Private Sub DeviceOpen()
 
-        ' The previous handle is closed before a new one is opened.
-        LIBAD4.LIBAD.ad_close(ADH)
-
         If LIBAD4exists = True Then 'Does the LIBAD dll exists in folder of Assemblies?
+
+            ' The previous handle is closed before a new one is opened.
+            LIBAD4.LIBAD.ad_close(ADH)
 
             ADH = LIBAD4.LIBAD.ad_open(TB_Devicename.Text)
             Errno = LIBAD4.LIBAD.errno
@@ -215,6 +215,7 @@ Public Class F_AD_Conv
         Timer1.Enabled = False
 
         If CB_OpenEveryLoop.Checked Then
+            LIBAD4.LIBAD.ad_close(ADH)
             ADH = LIBAD4.LIBAD.ad_open(TB_Devicename.Text)
             Errno = LIBAD4.LIBAD.errno
         End If
@@ -273,11 +274,9 @@ Public Class F_AD_Conv
                     L_Val(i).Text = "Error"
                     CounterReadError += 1
                     L_NumberOfReadErrors.Text = CounterReadError.ToString
-                    ' Each logged entry raises the limit by one, so the limit moves in step with
-                    ' CounterReadError.
+                    ' Only the first ListBoxErrorLimit read errors are logged.
                     If CounterReadError <= ListBoxErrorLimit Then
                         LB_Event.Items.Add(GetRunningSince() & " / " & readsuccess.ToString & " / " & CounterReadings.ToString)
-                        ListBoxErrorLimit += 1
                     End If
 
                     ' Errors are counted over all loops and successful reads never reset the
@@ -523,8 +522,8 @@ Public Class F_AD_Conv
     Private Sub F_AD_Conv_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
 
         If MsgBox("Realy close this window?", vbOKCancel) = vbOK Then
-            ' The handle is closed only if it is valid; Cancel keeps the form open.
-            If ADH >= 0 Then
+            ' Only a valid handle is closed, and only with the driver there; Cancel keeps the form open.
+            If ADH >= 0 And LIBAD4exists Then
                 LIBAD4.LIBAD.ad_close(ADH)
             End If
         Else
@@ -535,10 +534,9 @@ Public Class F_AD_Conv
 
     Public Sub BMC_AD_Open(Optional Msg As Boolean = True)
 
-        LIBAD4.LIBAD.ad_close(ADH)
-
         If LIBAD4exists = True Then 'Does the LIBAD dll exists in folder of Assemblies?
 
+            LIBAD4.LIBAD.ad_close(ADH)
             ADH = LIBAD4.LIBAD.ad_open(TB_Devicename.Text)
             Errno = LIBAD4.LIBAD.errno
 
