@@ -77,7 +77,10 @@ Public Class F_BC1A
             For j As Int32 = 0 To RX2ind - 1 Step 8
                 ch = CShort(RX2(j) - 1)
 
-                If T.TraceSelect = 2 Then
+                If T.TraceSelect = 2 AndAlso RX2(j) > 12 Then
+                    Tfadr += 1
+                    T.P(0, " adress out of range: " & Tfadr.ToString)
+                ElseIf T.TraceSelect = 2 Then
                     Tpos = RX2(j)
                     ' A zero marks this head as answering in this pass. Every head that still
                     ' holds a nonzero marker after the loop has its missed count raised.
