@@ -80,7 +80,7 @@ Public Class F_COM
 
         If String.IsNullOrEmpty(TB_Baud.Text) Then TB_Baud.Text = "300"
 
-        If S.Contains("COM" & NUD_PortNo.Text) Then
+        If Array.IndexOf(port, "COM" & NUD_PortNo.Text) >= 0 Then
 
             With SerialPort1
                 .Close()
@@ -90,7 +90,11 @@ Public Class F_COM
                 .DataBits = CInt(Val(TB_DataBits.Text))
                 .StopBits = CInt(Val(TB_StopBits.Text))
                 .Encoding = System.Text.Encoding.Default()
-                .Open()
+                Try
+                    .Open()
+                Catch ex As Exception
+                    ' The status label below shows that the port is not open.
+                End Try
             End With
 
         End If
@@ -140,7 +144,9 @@ Public Class F_COM
             Recived &= c
         Next
 
-        L_RX.BackColor = Color_Pos
-        Delay = DelayAnz
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub()
+                                                                  L_RX.BackColor = Color_Pos
+                                                                  Delay = DelayAnz
+                                                              End Sub))
     End Sub
 End Class
