@@ -19,7 +19,9 @@ Public Class F_DT
     Private Sub PrintDocument1_PrintPage_1(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         With e.Graphics
             .PageUnit = GraphicsUnit.Millimeter
-            .DrawString(String.Format("Überschrift Seite {0}", (index) + 1), New Font("arial", 20), Brushes.Black, New Point(30, 30))
+            Using fnt As New Font("arial", 20)
+                .DrawString(String.Format("Überschrift Seite {0}", (index) + 1), fnt, Brushes.Black, New Point(30, 30))
+            End Using
             ' In millimetres, 10 gives 100 mm.
             Dim Durchmesser = Diameter(index) * 10
             Dim rect As New Drawing.Rectangle(0, 0, Durchmesser, Durchmesser)
