@@ -113,7 +113,7 @@ Public Class F_FD : Inherits Form
             M_Var_LAB.TestFile = PathFileName(OpenFileDialog1.FileName)(1)
             M_Var_LAB.Test_PF = M_Var_LAB.TestPath & M_Var_LAB.TestFile & M_Var_LAB.DotTest
             L_TestPath.Text = M_Var_LAB.TestPath
-            TB_TestFile.Text = M_Var_LAB.TestFile
+            If TB_TestFile.Text = M_Var_LAB.TestFile Then TestFile_TextChanged() Else TB_TestFile.Text = M_Var_LAB.TestFile
             TB_TestFile.Select(TB_TestFile.TextLength, 1)
         End If
         TB_TestFile.Focus()
@@ -206,8 +206,8 @@ Public Class F_FD : Inherits Form
         ' Removing LF and then splitting on CR handles both CRLF and CR-only line ends. A file
         ' that uses LF alone becomes one single line.
         Zeilen = s1.Replace(vbLf, "").Split(CChar(vbCr))
-        ' The markers are checked again after decryption. If they are missing, only the message is
-        ' shown and the section arrays keep what they held before.
+        ' The markers are checked again after decryption. If they are missing, the section arrays
+        ' are emptied and the message is shown.
         If s1.Contains(CStr(Sektionen(0))) And
             s1.Contains(CStr(Sektionen(1))) Then
             ReDim SektDesc(-1)
@@ -236,7 +236,7 @@ Public Class F_FD : Inherits Form
 
             Next i
 
-        Else : MsgBox("File: " & FN & " is not a valid BT03 File", MsgBoxStyle.OkOnly, "Error")
+        Else : CloseTestFile() : MsgBox("File: " & FN & " is not a valid BT03 File", MsgBoxStyle.OkOnly, "Error")
         End If
     End Sub
     ''' <summary>

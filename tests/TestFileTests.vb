@@ -11,6 +11,7 @@ Public Class TestFileTests
     <Fact>
     Public Sub NewTest_SavedEncrypted_ComesBackWithResultsDescriptionAndStandard()
         Dim name As String = "Continued" & Date.Now.Ticks
+        Dim path As String = TestPath
         Try
             My.Forms.F_.CloseTest()
             My.Forms.F_SM.SM_Load()
@@ -43,7 +44,19 @@ Public Class TestFileTests
                 Assert.Equal({"-", "R"}, { .aRes(1).Status, .aRes(2).Status})
                 Assert.Equal("Lot 4711" & vbCrLf & "Operator A" & vbCrLf, .cDES)
             End With
+
+            ' The same name picked in another folder, where it doesn't exist, starts a new test.
+            With My.Forms.F_FD
+                .L_TestPath.Text = TestPath
+                .TB_TestFile.Text = name
+                .Show()
+                TestEnv.AnswerFileDialog("C:\other\" & name & ".BT3")
+                .B_FileName.PerformClick()
+                Assert.Equal({"Start-New-Test", "0"}, { .B_Start.Text, CStr(.SektData.Length)})
+                .Close()
+            End With
         Finally
+            TestPath = path
             oINI.EncryptRes = False
             My.Forms.F_.CloseTest()
         End Try
