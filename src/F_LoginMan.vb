@@ -96,6 +96,16 @@ Public Class F_LoginMan
     End Sub
 
     Private Sub B_save_Click(sender As Object, e As EventArgs) Handles B_save.Click
+        If HasSeparator(TB_UN00, TB_PW00, TB_LE00, TB_UN01, TB_PW01, TB_LE01, TB_UN02, TB_PW02, TB_LE02,
+                        TB_UN03, TB_PW03, TB_LE03, TB_UN04, TB_PW04, TB_LE04, TB_UN05, TB_PW05, TB_LE05,
+                        TB_UN06, TB_PW06, TB_LE06, TB_UN07, TB_PW07, TB_LE07, TB_UN08, TB_PW08, TB_LE08,
+                        TB_UN09, TB_PW09, TB_LE09, TB_UN10, TB_PW10, TB_LE10, TB_UN11, TB_PW11, TB_LE11,
+                        TB_UN12, TB_PW12, TB_LE12, TB_UN13, TB_PW13, TB_LE13, TB_UN14, TB_PW14, TB_LE14,
+                        TB_UN15, TB_PW15, TB_LE15) Then
+            MsgBox("The character | cannot be used in these fields.")
+            Exit Sub
+        End If
+
         oINI.Pass00 = Trim(TB_UN00.Text) & "|" & Trim(TB_PW00.Text) & "|" & Trim(TB_LE00.Text)
         oINI.Pass01 = Trim(TB_UN01.Text) & "|" & Trim(TB_PW01.Text) & "|" & Trim(TB_LE01.Text)
         oINI.Pass02 = Trim(TB_UN02.Text) & "|" & Trim(TB_PW02.Text) & "|" & Trim(TB_LE02.Text)
@@ -117,6 +127,13 @@ Public Class F_LoginMan
 
         Me.Hide()
     End Sub
+
+    Private Function HasSeparator(ParamArray boxes() As TextBox) As Boolean
+        For Each box As TextBox In boxes
+            If box.Text.Contains("|") Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CB_hide.CheckedChanged
         If CB_hide.Checked Then
