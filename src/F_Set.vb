@@ -90,8 +90,10 @@ Public Class F_Set
 
    Private Sub Form2Ini()
 
-      oINI.MainWindowSize.X = TB_Width.Text
-      oINI.MainWindowSize.Y = TB_Height.Text
+      If IsNumeric(TB_Width.Text) AndAlso IsNumeric(TB_Height.Text) Then
+         oINI.MainWindowSize.X = TB_Width.Text
+         oINI.MainWindowSize.Y = TB_Height.Text
+      End If
       If CB_Maximized.Checked Then
          oINI.MainWindowState = FormWindowState.Maximized
       Else
@@ -165,7 +167,9 @@ Public Class F_Set
 
    Private Sub TB_WidthHeight_Leave(sender As Object, e As EventArgs) _
       Handles TB_Height.Leave, TB_Width.Leave
-      SetSizeToValue(TB_Width.Text, TB_Height.Text)
+      Dim X, Y As Short
+      If Not Short.TryParse(TB_Width.Text, X) OrElse Not Short.TryParse(TB_Height.Text, Y) Then Exit Sub
+      SetSizeToValue(X, Y)
    End Sub
 
    Sub SetSizeToValue(X As Short, Y As Short)
