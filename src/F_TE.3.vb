@@ -284,6 +284,7 @@ Partial Public Class F_TE
         For i = aRes.Length - 1 To 1 Step -1
             If HeadNr = aRes(i).Head Then Exit For
         Next i
+        If i < 1 Then Return
         ' The old result is taken out of the statistics before its status changes, then added
         ' back. Reversing this order would count it twice or remove the wrong status.
         F_SM.SM_set_storno(i)

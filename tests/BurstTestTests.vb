@@ -64,6 +64,9 @@ Public Class BurstTestTests
                 Assert.Equal(mark, CStr(TE.C1FlexGrid1.GetData(1, 6)))
                 Assert.Equal(If(mark = "R", "1", "0"), TE.L_FailPinHole.Text)
             Next
+            ' The red key of a head without a result marks none.
+            TE.StatChange(2, "R")
+            Assert.Equal({"-", "0"}, {TE.aRes(1).Status, TE.L_FailPinHole.Text})
         Finally
             TE.Visible = False
         End Try
