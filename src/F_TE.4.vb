@@ -155,7 +155,7 @@ Partial Public Class F_TE
                 If F_SM.aKP(h).Done > p Then p = F_SM.aKP(h).Done
                 If F_SM.aKV(h).Done > V Then V = F_SM.aKV(h).Done
             Next
-            l1 = 60 / p : l2 = 60 / V
+            l1 = If(p > 0, 60 / p, 0) : l2 = If(V > 0, 60 / V, 0)
 
             For i As Byte = 0 To 80
                 Dim cp, cV As Object
