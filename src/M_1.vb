@@ -202,7 +202,7 @@ Module M_1
             BASIStoDEZ = 0
         ElseIf BaCode < 58 Then
             BASIStoDEZ = BaCode - 48
-        ElseIf BaCode < 96 Then
+        ElseIf BaCode < 97 Then
             BASIStoDEZ = 0
         ElseIf BaCode < 123 Then
             BASIStoDEZ = BaCode - 87
