@@ -13,7 +13,7 @@ Friend Module M_Print_LAB
 		Dim ImportText() As String = Split(F_TE.cDES, vbNewLine)
 		Dim RTB As RenderText
 		Dim RA As New RenderArea
-		Dim i As Byte
+		Dim i As Integer
 		RA.Style.Font = New Font("Courier New", 10)
 		For i = 1 To ImportText.Length
 			RTB = New RenderText(ImportText(i - 1) & vbNewLine)
