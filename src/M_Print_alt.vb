@@ -82,6 +82,7 @@ Module M_Print_alt
         ' an "X" in the current font.
         y += DY
 
+        Fnt.Dispose()
         Fnt = New Font("Arial", 16)
         DY = g.MeasureString("X", Fnt).Height  ' Line increment
         g.DrawString("Factory: Lot 1, Example Industrial Park", Fnt, Brushes.Black, x, y, sf)
@@ -91,6 +92,7 @@ Module M_Print_alt
         g.DrawString("Phone +00-0-0000000 / 1", Fnt, Brushes.Black, x, y, sf)
         y += DY
 
+        Fnt.Dispose()
     End Sub
 
 
@@ -107,6 +109,7 @@ Module M_Print_alt
             g.DrawString(TD(n - 1), Fnt, Brushes.Black, x, y, sf)
             y += DY
         Next
+        Fnt.Dispose()
     End Sub
 
 
@@ -165,6 +168,8 @@ Module M_Print_alt
                  , Fnt, Brushes.Black, x + 0 * PrintWidth / 3, y, sf)
         g.DrawString("Condoms fail Total   :" & rb(6, F_SM.nFAIL), Fnt, Brushes.Black, x + 1 * PrintWidth / 3, y, sf)
         y += 2 * DY
+        Fnt.Dispose()
+        FB.Dispose()
 
     End Sub
 
@@ -262,6 +267,8 @@ Module M_Print_alt
 
         Loop
 
+        Fnt.Dispose()
+        FB.Dispose()
     End Sub
 
     Public Sub DrawHistogram(ByRef g As System.Drawing.Graphics, _
@@ -476,6 +483,12 @@ Module M_Print_alt
         ' upward, so the label ends up vertically centred.
         DrawRotatedText(g, xLinks, (yDa + yLe) / 2 + TextHalfWidth, 270, sLabelX, FontData, Brushes.Black)
         DrawRotatedText(g, xHalfL, (yDa + yLe) / 2 + TextHalfWidth, 270, sLabelX, FontData, Brushes.Black)
+        FontData.Dispose()
+        FontText.Dispose()
+        P.Dispose()
+        Pen1.Dispose()
+        Pen2.Dispose()
+        Pen3.Dispose()
 
 
     End Sub
@@ -527,6 +540,8 @@ Module M_Print_alt
         ' covers them plus one blank line.
         PrintCalibHeads(g, x, y, sf, PrintWidth, CalibLines, 0)
         PrintCalibHeads(g, x, y, sf, PrintWidth, CalibLines, 6)
+        FontH.Dispose()
+        FontText.Dispose()
 
     End Sub
 
@@ -607,6 +622,10 @@ Module M_Print_alt
 
         End If
 
+        FontText.Dispose()
+        FontNumb.Dispose()
+        FontFunc.Dispose()
+        PenR.Dispose()
     End Sub
 
 End Module
