@@ -132,7 +132,7 @@ Public Class T
         Dim w16 As Int16 = If(W >= 0, W, Screen.PrimaryScreen.WorkingArea.Size.Width)
         Dim h16 As Int16 = If(H >= 0, H * 14 + 89, Height)
         Me.Size = New Point(w16, h16)
-        BisZeile = CType(H, Byte)
+        If H >= 0 Then BisZeile = CType(H, Byte)
     End Sub
     ''' <summary>
     ''' Places the window in a corner of the working area. It uses the current Size, so call it
@@ -162,7 +162,7 @@ Public Class T
     ''' </summary>
     Public Sub P_RowPos(ColNr As Byte, Colpos As UInt16, Usize As UInt16, Optional Col As Color = Nothing, Optional Text As String = "", Optional TT As String = "")
         Visible = True
-        Dim TT2 As New System.Windows.Forms.ToolTip
+        Static TT2 As New System.Windows.Forms.ToolTip
         For Zeile As Byte = 0 To BisZeile
             aL(ColNr, Zeile).Location = New Point(Colpos, aL(ColNr, Zeile).Location.Y)
             aL(ColNr, Zeile).Size = 
