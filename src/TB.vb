@@ -46,7 +46,7 @@ Partial Public Class TB
             End If
             ' The counter is raised before the placeholders are replaced, so "Line:" gets this
             ' message's number.
-            Counter(ChNr) += 1
+            If Counter(ChNr) < Short.MaxValue Then Counter(ChNr) += 1
             NewLog(ChNr) = True
             If Ausgabe.Contains("Line:") Then Ausgabe = Ausgabe.Replace("Line:", M_1.I2Str(Counter(ChNr), 4) & ":")
             If Ausgabe.Contains("DateTimeNow:") Then Ausgabe = Ausgabe.Replace("DateTimeNow:", M_1.DateTimeNow2Str())
