@@ -79,9 +79,12 @@ Module M_InputDevices
                 .Parity = IO.Ports.Parity.None      ' Parity        ' keine Parität - im Normalfall
                 .StopBits = StopBits.One            ' StoppBit      ' im Normalfall: eins
                 .Encoding = System.Text.Encoding.Default
-                ' Open throws if the port is in use or unavailable; there is no handler here, so
-                ' the exception reaches the caller.
-                .Open()
+                ' Open throws if the port is in use or unavailable; the port then stays closed and
+                ' the branch below says so.
+                Try
+                    .Open()
+                Catch ex As Exception
+                End Try
                 .RtsEnable = False                 ' Können bei Verwendung von Adaptern nötig sein
                 .DtrEnable = True
             End With
