@@ -1,4 +1,0 @@
-Partial Class F_
-    Inherits System.Windows.Forms.Form
-
-End Class

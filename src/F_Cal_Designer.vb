@@ -1,4 +1,0 @@
-Partial Class F_Cal
-    Inherits System.Windows.Forms.Form
-
-End Class
